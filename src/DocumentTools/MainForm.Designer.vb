@@ -1,0 +1,798 @@
+Imports Strings
+
+Namespace DocumentTools
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me._components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
+        Me.InputFileDialog = New System.Windows.Forms.OpenFileDialog()
+        Me.OutputFolderDialog = New System.Windows.Forms.FolderBrowserDialog()
+        Me.AccentColorDialog = New System.Windows.Forms.ColorDialog()
+        Me.RefreshTimer = New System.Windows.Forms.Timer(Me._components)
+        Me.ListContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolsContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.ClearMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CopyMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PasteMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RenameMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeleteMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RefreshMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ScanWorker = New System.ComponentModel.BackgroundWorker()
+        Me.ExportWorker = New System.ComponentModel.BackgroundWorker()
+        Me.HeaderPanel = New System.Windows.Forms.Panel()
+        Me.MainLayoutPanel = New System.Windows.Forms.TableLayoutPanel()
+        Me.MenuToolStrip = New System.Windows.Forms.ToolStrip()
+        Me.AddFilesButton = New System.Windows.Forms.ToolStripButton()
+        Me.AddFolderButton = New System.Windows.Forms.ToolStripButton()
+        Me.RemoveSelectedButton = New System.Windows.Forms.ToolStripButton()
+        Me.ClearFileListButton = New System.Windows.Forms.ToolStripButton()
+        Me.Separator10 = New System.Windows.Forms.ToolStripSeparator()
+        Me.OpenTargetButton = New System.Windows.Forms.ToolStripButton()
+        Me.Separator11 = New System.Windows.Forms.ToolStripSeparator()
+        Me.SettingsButton = New System.Windows.Forms.ToolStripButton()
+        Me.Separator12 = New System.Windows.Forms.ToolStripSeparator()
+        Me.SelectCommandSplitButton = New System.Windows.Forms.ToolStripSplitButton()
+        Me.AcceptRejectTrackMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RemoveObjectsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Separator14 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ChangePageSetupMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SplitPagesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Separator15 = New System.Windows.Forms.ToolStripSeparator()
+        Me.RemoveHeaderFooterMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MergeAllFilesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ConvertButton = New System.Windows.Forms.ToolStripButton()
+        Me.Separator13 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ListLayoutPanel = New System.Windows.Forms.TableLayoutPanel()
+        Me.OptionButton = New System.Windows.Forms.Button()
+        Me.ToolbarPanel = New System.Windows.Forms.Panel()
+        Me.OptionsListBox = New System.Windows.Forms.ListBox()
+        Me.StartButton = New System.Windows.Forms.Button()
+        Me.FileListView = New System.Windows.Forms.ListView()
+        Me.NameColumn = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.SizeColumn = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.DateColumn = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ContentPanel = New System.Windows.Forms.Panel()
+        Me.StatusLabel = New System.Windows.Forms.Label()
+        Me.FooterPanel = New System.Windows.Forms.Panel()
+        Me.FilesLabel = New System.Windows.Forms.Label()
+        Me.TitleLabel = New System.Windows.Forms.Label()
+        Me.MainMenuStrip = New System.Windows.Forms.MenuStrip()
+        Me.OptionsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FileSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.SettingsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LogMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReportMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UndoMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RedoMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SelectAllMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EditSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.ViewMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StatusLine = New System.Windows.Forms.StatusStrip()
+        Me.StatusMessageLabel = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.ProgressLabel = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.CountLabel = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.ButtonLayoutPanel = New System.Windows.Forms.TableLayoutPanel()
+        Me.ThumbnailWorker = New System.ComponentModel.BackgroundWorker()
+        Me.PreviewPanel = New System.Windows.Forms.Panel()
+        Me.PreviewLabel = New System.Windows.Forms.Label()
+        Me.StopButton = New System.Windows.Forms.Button()
+        Me.ProgressBar = New System.Windows.Forms.ProgressBar()
+        Me.OptionsPanel = New System.Windows.Forms.Panel()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.ListContextMenu.SuspendLayout()
+        Me.ToolsContextMenu.SuspendLayout()
+        Me.HeaderPanel.SuspendLayout()
+        Me.MainLayoutPanel.SuspendLayout()
+        Me.MenuToolStrip.SuspendLayout()
+        Me.ListLayoutPanel.SuspendLayout()
+        Me.ToolbarPanel.SuspendLayout()
+        Me.ContentPanel.SuspendLayout()
+        Me.FooterPanel.SuspendLayout()
+        Me.MainMenuStrip.SuspendLayout()
+        Me.StatusLine.SuspendLayout()
+        Me.PreviewPanel.SuspendLayout()
+        Me.OptionsPanel.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'InputFileDialog
+        '
+        Me.InputFileDialog.Multiselect = True
+        Me.InputFileDialog.Title = StringTable.GetString279()
+        '
+        'RefreshTimer
+        '
+        Me.RefreshTimer.Interval = 3000
+        '
+        'ListContextMenu
+        '
+        Me.ListContextMenu.Font = New System.Drawing.Font(StringTable.GetString280(), 9.0!)
+        Me.ListContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.SaveMenuItem, Me.ExitMenuItem})
+        Me.ListContextMenu.Name = StringTable.GetString281()
+        Me.ListContextMenu.ShowImageMargin = False
+        Me.ListContextMenu.Size = New System.Drawing.Size(150, 70)
+        '
+        'FileMenuItem
+        '
+        Me.FileMenuItem.Name = StringTable.GetString282()
+        Me.FileMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me.FileMenuItem.Text = StringTable.GetString283()
+        '
+        'SaveMenuItem
+        '
+        Me.SaveMenuItem.Name = StringTable.GetString284()
+        Me.SaveMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me.SaveMenuItem.Text = StringTable.GetString285()
+        '
+        'ExitMenuItem
+        '
+        Me.ExitMenuItem.Name = StringTable.GetString286()
+        Me.ExitMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me.ExitMenuItem.Text = StringTable.GetString287()
+        '
+        'ToolsContextMenu
+        '
+        Me.ToolsContextMenu.Font = New System.Drawing.Font(StringTable.GetString280(), 8.25!)
+        Me.ToolsContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ClearMenuItem, Me.CopyMenuItem, Me.PasteMenuItem, Me.RenameMenuItem, Me.DeleteMenuItem, Me.RefreshMenuItem})
+        Me.ToolsContextMenu.Name = StringTable.GetString281()
+        Me.ToolsContextMenu.ShowImageMargin = False
+        Me.ToolsContextMenu.Size = New System.Drawing.Size(147, 136)
+        '
+        'ClearMenuItem
+        '
+        Me.ClearMenuItem.Name = StringTable.GetString288()
+        Me.ClearMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me.ClearMenuItem.Text = StringTable.GetString283()
+        '
+        'CopyMenuItem
+        '
+        Me.CopyMenuItem.Name = StringTable.GetString289()
+        Me.CopyMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me.CopyMenuItem.Text = StringTable.GetString285()
+        '
+        'PasteMenuItem
+        '
+        Me.PasteMenuItem.Name = StringTable.GetString290()
+        Me.PasteMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me.PasteMenuItem.Text = StringTable.GetString291()
+        '
+        'RenameMenuItem
+        '
+        Me.RenameMenuItem.Name = StringTable.GetString292()
+        Me.RenameMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me.RenameMenuItem.Text = StringTable.GetString293()
+        '
+        'DeleteMenuItem
+        '
+        Me.DeleteMenuItem.Name = StringTable.GetString294()
+        Me.DeleteMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me.DeleteMenuItem.Text = StringTable.GetString287()
+        '
+        'RefreshMenuItem
+        '
+        Me.RefreshMenuItem.Name = StringTable.GetString295()
+        Me.RefreshMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me.RefreshMenuItem.Text = StringTable.GetString296()
+        '
+        'HeaderPanel
+        '
+        Me.HeaderPanel.Controls.Add(Me.MainLayoutPanel)
+        Me.HeaderPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.HeaderPanel.Location = New System.Drawing.Point(1, 1)
+        Me.HeaderPanel.Name = StringTable.GetString297()
+        Me.HeaderPanel.Size = New System.Drawing.Size(934, 641)
+        Me.HeaderPanel.TabIndex = 116
+        '
+        'MainLayoutPanel
+        '
+        Me.MainLayoutPanel.BackColor = System.Drawing.Color.Transparent
+        Me.MainLayoutPanel.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.[Single]
+        Me.MainLayoutPanel.ColumnCount = 1
+        Me.MainLayoutPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.MainLayoutPanel.Controls.Add(Me.MenuToolStrip, 0, 2)
+        Me.MainLayoutPanel.Controls.Add(Me.ListLayoutPanel, 0, 5)
+        Me.MainLayoutPanel.Controls.Add(Me.FileListView, 0, 3)
+        Me.MainLayoutPanel.Controls.Add(Me.ContentPanel, 0, 1)
+        Me.MainLayoutPanel.Controls.Add(Me.FooterPanel, 0, 4)
+        Me.MainLayoutPanel.Controls.Add(Me.MainMenuStrip, 0, 0)
+        Me.MainLayoutPanel.Controls.Add(Me.StatusLine, 0, 6)
+        Me.MainLayoutPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MainLayoutPanel.Location = New System.Drawing.Point(0, 0)
+        Me.MainLayoutPanel.Name = StringTable.GetString298()
+        Me.MainLayoutPanel.RowCount = 7
+        Me.MainLayoutPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 22.0!))
+        Me.MainLayoutPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 23.0!))
+        Me.MainLayoutPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 69.0!))
+        Me.MainLayoutPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.MainLayoutPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 23.0!))
+        Me.MainLayoutPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 63.0!))
+        Me.MainLayoutPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 21.0!))
+        Me.MainLayoutPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
+        Me.MainLayoutPanel.Size = New System.Drawing.Size(934, 641)
+        Me.MainLayoutPanel.TabIndex = 115
+        '
+        'MenuToolStrip
+        '
+        Me.MenuToolStrip.BackColor = System.Drawing.Color.Transparent
+        Me.MenuToolStrip.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.MenuToolStrip.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MenuToolStrip.Font = New System.Drawing.Font(StringTable.GetString280(), 9.0!)
+        Me.MenuToolStrip.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.MenuToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddFilesButton, Me.AddFolderButton, Me.RemoveSelectedButton, Me.ClearFileListButton, Me.Separator10, Me.OpenTargetButton, Me.Separator11, Me.SettingsButton, Me.Separator12, Me.SelectCommandSplitButton, Me.ConvertButton, Me.Separator13})
+        Me.MenuToolStrip.Location = New System.Drawing.Point(1, 48)
+        Me.MenuToolStrip.Name = StringTable.GetString299()
+        Me.MenuToolStrip.Size = New System.Drawing.Size(932, 69)
+        Me.MenuToolStrip.TabIndex = 0
+        Me.MenuToolStrip.Text = StringTable.GetString300()
+        '
+        'AddFilesButton
+        '
+        Me.AddFilesButton.Image = CType(resources.GetObject(StringTable.GetString301()), System.Drawing.Image)
+        Me.AddFilesButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.AddFilesButton.Name = StringTable.GetString302()
+        Me.AddFilesButton.Size = New System.Drawing.Size(62, 66)
+        Me.AddFilesButton.Text = StringTable.GetString303()
+        Me.AddFilesButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'AddFolderButton
+        '
+        Me.AddFolderButton.Image = CType(resources.GetObject(StringTable.GetString304()), System.Drawing.Image)
+        Me.AddFolderButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.AddFolderButton.Name = StringTable.GetString305()
+        Me.AddFolderButton.Size = New System.Drawing.Size(72, 66)
+        Me.AddFolderButton.Text = StringTable.GetString306()
+        Me.AddFolderButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'RemoveSelectedButton
+        '
+        Me.RemoveSelectedButton.Image = CType(resources.GetObject(StringTable.GetString307()), System.Drawing.Image)
+        Me.RemoveSelectedButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.RemoveSelectedButton.Name = StringTable.GetString308()
+        Me.RemoveSelectedButton.Size = New System.Drawing.Size(104, 66)
+        Me.RemoveSelectedButton.Text = StringTable.GetString309()
+        Me.RemoveSelectedButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'ClearFileListButton
+        '
+        Me.ClearFileListButton.Image = CType(resources.GetObject(StringTable.GetString310()), System.Drawing.Image)
+        Me.ClearFileListButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ClearFileListButton.Name = StringTable.GetString311()
+        Me.ClearFileListButton.Size = New System.Drawing.Size(83, 66)
+        Me.ClearFileListButton.Text = StringTable.GetString312()
+        Me.ClearFileListButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Separator10
+        '
+        Me.Separator10.Name = StringTable.GetString313()
+        Me.Separator10.Size = New System.Drawing.Size(6, 69)
+        '
+        'OpenTargetButton
+        '
+        Me.OpenTargetButton.Image = AppImages.OpenTargetImage
+        Me.OpenTargetButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.OpenTargetButton.Name = StringTable.GetString314()
+        Me.OpenTargetButton.Size = New System.Drawing.Size(111, 66)
+        Me.OpenTargetButton.Text = StringTable.GetString315()
+        Me.OpenTargetButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Separator11
+        '
+        Me.Separator11.Name = StringTable.GetString316()
+        Me.Separator11.Size = New System.Drawing.Size(6, 69)
+        '
+        'SettingsButton
+        '
+        Me.SettingsButton.Image = CType(resources.GetObject(StringTable.GetString317()), System.Drawing.Image)
+        Me.SettingsButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.SettingsButton.Name = StringTable.GetString318()
+        Me.SettingsButton.Size = New System.Drawing.Size(92, 66)
+        Me.SettingsButton.Text = StringTable.GetString319()
+        Me.SettingsButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Separator12
+        '
+        Me.Separator12.Name = StringTable.GetString320()
+        Me.Separator12.Size = New System.Drawing.Size(6, 69)
+        '
+        'SelectCommandSplitButton
+        '
+        Me.SelectCommandSplitButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AcceptRejectTrackMenuItem, Me.RemoveObjectsMenuItem, Me.Separator14, Me.ChangePageSetupMenuItem, Me.SplitPagesMenuItem, Me.Separator15, Me.RemoveHeaderFooterMenuItem, Me.MergeAllFilesMenuItem})
+        Me.SelectCommandSplitButton.Image = CType(resources.GetObject(StringTable.GetString321()), System.Drawing.Image)
+        Me.SelectCommandSplitButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.SelectCommandSplitButton.Name = StringTable.GetString322()
+        Me.SelectCommandSplitButton.Size = New System.Drawing.Size(141, 66)
+        Me.SelectCommandSplitButton.Text = StringTable.GetString323()
+        Me.SelectCommandSplitButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'AcceptRejectTrackMenuItem
+        '
+        Me.AcceptRejectTrackMenuItem.Name = StringTable.GetString267()
+        Me.AcceptRejectTrackMenuItem.Size = New System.Drawing.Size(311, 22)
+        Me.AcceptRejectTrackMenuItem.Text = StringTable.GetString324()
+        '
+        'RemoveObjectsMenuItem
+        '
+        Me.RemoveObjectsMenuItem.Name = StringTable.GetString268()
+        Me.RemoveObjectsMenuItem.Size = New System.Drawing.Size(311, 22)
+        Me.RemoveObjectsMenuItem.Text = StringTable.GetString325()
+        '
+        'Separator14
+        '
+        Me.Separator14.Name = StringTable.GetString326()
+        Me.Separator14.Size = New System.Drawing.Size(308, 6)
+        '
+        'ChangePageSetupMenuItem
+        '
+        Me.ChangePageSetupMenuItem.Name = StringTable.GetString269()
+        Me.ChangePageSetupMenuItem.Size = New System.Drawing.Size(311, 22)
+        Me.ChangePageSetupMenuItem.Text = StringTable.GetString327()
+        '
+        'SplitPagesMenuItem
+        '
+        Me.SplitPagesMenuItem.Name = StringTable.GetString270()
+        Me.SplitPagesMenuItem.Size = New System.Drawing.Size(311, 22)
+        Me.SplitPagesMenuItem.Text = StringTable.GetString328()
+        '
+        'Separator15
+        '
+        Me.Separator15.Name = StringTable.GetString329()
+        Me.Separator15.Size = New System.Drawing.Size(308, 6)
+        '
+        'RemoveHeaderFooterMenuItem
+        '
+        Me.RemoveHeaderFooterMenuItem.Name = StringTable.GetString271()
+        Me.RemoveHeaderFooterMenuItem.Size = New System.Drawing.Size(311, 22)
+        Me.RemoveHeaderFooterMenuItem.Text = StringTable.GetString330()
+        '
+        'MergeAllFilesMenuItem
+        '
+        Me.MergeAllFilesMenuItem.Name = StringTable.GetString272()
+        Me.MergeAllFilesMenuItem.Size = New System.Drawing.Size(311, 22)
+        Me.MergeAllFilesMenuItem.Text = StringTable.GetString331()
+        '
+        'ConvertButton
+        '
+        Me.ConvertButton.Image = CType(resources.GetObject(StringTable.GetString332()), System.Drawing.Image)
+        Me.ConvertButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ConvertButton.Name = StringTable.GetString333()
+        Me.ConvertButton.Size = New System.Drawing.Size(98, 66)
+        Me.ConvertButton.Text = StringTable.GetString334()
+        Me.ConvertButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Separator13
+        '
+        Me.Separator13.Name = StringTable.GetString335()
+        Me.Separator13.Size = New System.Drawing.Size(6, 69)
+        '
+        'ListLayoutPanel
+        '
+        Me.ListLayoutPanel.ColumnCount = 3
+        Me.ListLayoutPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.ListLayoutPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 193.0!))
+        Me.ListLayoutPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 186.0!))
+        Me.ListLayoutPanel.Controls.Add(Me.OptionButton, 1, 0)
+        Me.ListLayoutPanel.Controls.Add(Me.ToolbarPanel, 0, 0)
+        Me.ListLayoutPanel.Controls.Add(Me.StartButton, 1, 0)
+        Me.ListLayoutPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ListLayoutPanel.Location = New System.Drawing.Point(1, 555)
+        Me.ListLayoutPanel.Margin = New System.Windows.Forms.Padding(0)
+        Me.ListLayoutPanel.Name = StringTable.GetString336()
+        Me.ListLayoutPanel.RowCount = 1
+        Me.ListLayoutPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.ListLayoutPanel.Size = New System.Drawing.Size(932, 63)
+        Me.ListLayoutPanel.TabIndex = 1
+        '
+        'OptionButton
+        '
+        Me.OptionButton.BackColor = System.Drawing.Color.Transparent
+        Me.OptionButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.OptionButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me.OptionButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
+        Me.OptionButton.Font = New System.Drawing.Font(StringTable.GetString280(), 10.0!, System.Drawing.FontStyle.Bold)
+        Me.OptionButton.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.OptionButton.Image = CType(resources.GetObject(StringTable.GetString337()), System.Drawing.Image)
+        Me.OptionButton.Location = New System.Drawing.Point(748, 2)
+        Me.OptionButton.Margin = New System.Windows.Forms.Padding(2)
+        Me.OptionButton.Name = StringTable.GetString338()
+        Me.OptionButton.Size = New System.Drawing.Size(182, 59)
+        Me.OptionButton.TabIndex = 2
+        Me.OptionButton.Text = StringTable.GetString315()
+        Me.OptionButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.OptionButton.UseVisualStyleBackColor = False
+        '
+        'ToolbarPanel
+        '
+        Me.ToolbarPanel.Controls.Add(Me.OptionsListBox)
+        Me.ToolbarPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ToolbarPanel.Location = New System.Drawing.Point(3, 3)
+        Me.ToolbarPanel.Name = StringTable.GetString0()
+        Me.ToolbarPanel.Size = New System.Drawing.Size(547, 57)
+        Me.ToolbarPanel.TabIndex = 0
+        '
+        'OptionsListBox
+        '
+        Me.OptionsListBox.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.OptionsListBox.Font = New System.Drawing.Font(StringTable.GetString280(), 10.0!)
+        Me.OptionsListBox.FormattingEnabled = True
+        Me.OptionsListBox.ItemHeight = 17
+        Me.OptionsListBox.Items.AddRange(New Object() {StringTable.GetString339(), StringTable.GetString340(), StringTable.GetString341(), StringTable.GetString342(), StringTable.GetString343(), StringTable.GetString344()})
+        Me.OptionsListBox.Location = New System.Drawing.Point(0, 0)
+        Me.OptionsListBox.Name = StringTable.GetString345()
+        Me.OptionsListBox.Size = New System.Drawing.Size(547, 57)
+        Me.OptionsListBox.TabIndex = 0
+        '
+        'StartButton
+        '
+        Me.StartButton.BackColor = System.Drawing.Color.Transparent
+        Me.StartButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.StartButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me.StartButton.Font = New System.Drawing.Font(StringTable.GetString280(), 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StartButton.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.StartButton.Image = CType(resources.GetObject(StringTable.GetString346()), System.Drawing.Image)
+        Me.StartButton.Location = New System.Drawing.Point(554, 1)
+        Me.StartButton.Margin = New System.Windows.Forms.Padding(1)
+        Me.StartButton.Name = StringTable.GetString347()
+        Me.StartButton.Size = New System.Drawing.Size(191, 61)
+        Me.StartButton.TabIndex = 1
+        Me.StartButton.Text = StringTable.GetString273()
+        Me.StartButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.StartButton.UseMnemonic = False
+        Me.StartButton.UseVisualStyleBackColor = False
+        '
+        'FileListView
+        '
+        Me.FileListView.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FileListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.NameColumn, Me.SizeColumn, Me.DateColumn})
+        Me.FileListView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FileListView.Font = New System.Drawing.Font(StringTable.GetString280(), 9.0!)
+        Me.FileListView.FullRowSelect = True
+        Me.FileListView.GridLines = True
+        Me.FileListView.HideSelection = False
+        Me.FileListView.Location = New System.Drawing.Point(1, 118)
+        Me.FileListView.Margin = New System.Windows.Forms.Padding(0)
+        Me.FileListView.Name = StringTable.GetString348()
+        Me.FileListView.Size = New System.Drawing.Size(932, 412)
+        Me.FileListView.TabIndex = 76
+        Me.FileListView.UseCompatibleStateImageBehavior = False
+        Me.FileListView.View = System.Windows.Forms.View.Details
+        '
+        'NameColumn
+        '
+        Me.NameColumn.Text = StringTable.GetString349()
+        Me.NameColumn.Width = 452
+        '
+        'SizeColumn
+        '
+        Me.SizeColumn.Text = StringTable.GetString350()
+        Me.SizeColumn.Width = 244
+        '
+        'DateColumn
+        '
+        Me.DateColumn.Text = StringTable.GetString351()
+        Me.DateColumn.Width = 202
+        '
+        'ContentPanel
+        '
+        Me.ContentPanel.BackColor = System.Drawing.Color.Transparent
+        Me.ContentPanel.Controls.Add(Me.StatusLabel)
+        Me.ContentPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ContentPanel.Location = New System.Drawing.Point(1, 24)
+        Me.ContentPanel.Margin = New System.Windows.Forms.Padding(0)
+        Me.ContentPanel.Name = StringTable.GetString352()
+        Me.ContentPanel.Size = New System.Drawing.Size(932, 23)
+        Me.ContentPanel.TabIndex = 48
+        '
+        'StatusLabel
+        '
+        Me.StatusLabel.BackColor = System.Drawing.Color.Transparent
+        Me.StatusLabel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.StatusLabel.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StatusLabel.ForeColor = System.Drawing.Color.SlateGray
+        Me.StatusLabel.Location = New System.Drawing.Point(0, 0)
+        Me.StatusLabel.Name = StringTable.GetString353()
+        Me.StatusLabel.Size = New System.Drawing.Size(932, 23)
+        Me.StatusLabel.TabIndex = 72
+        Me.StatusLabel.Text = StringTable.GetString354()
+        Me.StatusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'FooterPanel
+        '
+        Me.FooterPanel.BackColor = System.Drawing.Color.Transparent
+        Me.MainLayoutPanel.SetColumnSpan(Me.FooterPanel, 2)
+        Me.FooterPanel.Controls.Add(Me.FilesLabel)
+        Me.FooterPanel.Controls.Add(Me.TitleLabel)
+        Me.FooterPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FooterPanel.Location = New System.Drawing.Point(1, 531)
+        Me.FooterPanel.Margin = New System.Windows.Forms.Padding(0)
+        Me.FooterPanel.Name = StringTable.GetString355()
+        Me.FooterPanel.Size = New System.Drawing.Size(932, 23)
+        Me.FooterPanel.TabIndex = 47
+        '
+        'FilesLabel
+        '
+        Me.FilesLabel.AutoSize = True
+        Me.FilesLabel.BackColor = System.Drawing.Color.Transparent
+        Me.FilesLabel.Dock = System.Windows.Forms.DockStyle.Right
+        Me.FilesLabel.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilesLabel.ForeColor = System.Drawing.Color.SlateGray
+        Me.FilesLabel.Location = New System.Drawing.Point(932, 0)
+        Me.FilesLabel.Name = StringTable.GetString356()
+        Me.FilesLabel.Size = New System.Drawing.Size(0, 13)
+        Me.FilesLabel.TabIndex = 72
+        Me.FilesLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'TitleLabel
+        '
+        Me.TitleLabel.BackColor = System.Drawing.Color.Transparent
+        Me.TitleLabel.Dock = System.Windows.Forms.DockStyle.Left
+        Me.TitleLabel.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TitleLabel.ForeColor = System.Drawing.Color.SlateGray
+        Me.TitleLabel.Location = New System.Drawing.Point(0, 0)
+        Me.TitleLabel.Name = StringTable.GetString13()
+        Me.TitleLabel.Size = New System.Drawing.Size(383, 23)
+        Me.TitleLabel.TabIndex = 71
+        Me.TitleLabel.Text = StringTable.GetString357()
+        Me.TitleLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'MainMenuStrip
+        '
+        Me.MainMenuStrip.BackColor = System.Drawing.Color.Transparent
+        Me.MainMenuStrip.Font = New System.Drawing.Font(StringTable.GetString280(), 9.0!)
+        Me.MainMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OptionsMenuItem, Me.LogMenuItem, Me.UndoMenuItem})
+        Me.MainMenuStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
+        Me.MainMenuStrip.Location = New System.Drawing.Point(1, 1)
+        Me.MainMenuStrip.Name = StringTable.GetString358()
+        Me.MainMenuStrip.Size = New System.Drawing.Size(932, 22)
+        Me.MainMenuStrip.TabIndex = 5
+        Me.MainMenuStrip.Text = StringTable.GetString359()
+        '
+        'OptionsMenuItem
+        '
+        Me.OptionsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutMenuItem, Me.HelpMenuItem, Me.FileSeparator, Me.SettingsMenuItem})
+        Me.OptionsMenuItem.Name = StringTable.GetString360()
+        Me.OptionsMenuItem.Size = New System.Drawing.Size(37, 18)
+        Me.OptionsMenuItem.Text = StringTable.GetString361()
+        '
+        'AboutMenuItem
+        '
+        Me.AboutMenuItem.Name = StringTable.GetString362()
+        Me.AboutMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me.AboutMenuItem.Text = StringTable.GetString363()
+        '
+        'HelpMenuItem
+        '
+        Me.HelpMenuItem.Name = StringTable.GetString364()
+        Me.HelpMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me.HelpMenuItem.Text = StringTable.GetString365()
+        '
+        'FileSeparator
+        '
+        Me.FileSeparator.Name = StringTable.GetString366()
+        Me.FileSeparator.Size = New System.Drawing.Size(184, 6)
+        '
+        'SettingsMenuItem
+        '
+        Me.SettingsMenuItem.Name = StringTable.GetString367()
+        Me.SettingsMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me.SettingsMenuItem.Text = StringTable.GetString368()
+        '
+        'LogMenuItem
+        '
+        Me.LogMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReportMenuItem})
+        Me.LogMenuItem.Name = StringTable.GetString369()
+        Me.LogMenuItem.Size = New System.Drawing.Size(46, 18)
+        Me.LogMenuItem.Text = StringTable.GetString370()
+        '
+        'ReportMenuItem
+        '
+        Me.ReportMenuItem.Name = StringTable.GetString371()
+        Me.ReportMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.ReportMenuItem.Text = StringTable.GetString334()
+        '
+        'UndoMenuItem
+        '
+        Me.UndoMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RedoMenuItem, Me.SelectAllMenuItem, Me.EditSeparator, Me.ViewMenuItem})
+        Me.UndoMenuItem.Name = StringTable.GetString372()
+        Me.UndoMenuItem.Size = New System.Drawing.Size(44, 18)
+        Me.UndoMenuItem.Text = StringTable.GetString373()
+        '
+        'RedoMenuItem
+        '
+        Me.RedoMenuItem.Name = StringTable.GetString374()
+        Me.RedoMenuItem.Size = New System.Drawing.Size(129, 22)
+        Me.RedoMenuItem.Text = StringTable.GetString373()
+        '
+        'SelectAllMenuItem
+        '
+        Me.SelectAllMenuItem.Name = StringTable.GetString375()
+        Me.SelectAllMenuItem.Size = New System.Drawing.Size(129, 22)
+        Me.SelectAllMenuItem.Text = StringTable.GetString376()
+        '
+        'EditSeparator
+        '
+        Me.EditSeparator.Name = StringTable.GetString377()
+        Me.EditSeparator.Size = New System.Drawing.Size(126, 6)
+        '
+        'ViewMenuItem
+        '
+        Me.ViewMenuItem.Name = StringTable.GetString378()
+        Me.ViewMenuItem.Size = New System.Drawing.Size(129, 22)
+        Me.ViewMenuItem.Text = StringTable.GetString36()
+        '
+        'StatusLine
+        '
+        Me.StatusLine.BackColor = System.Drawing.Color.Transparent
+        Me.StatusLine.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StatusMessageLabel, Me.ProgressLabel, Me.CountLabel})
+        Me.StatusLine.Location = New System.Drawing.Point(1, 619)
+        Me.StatusLine.Name = StringTable.GetString379()
+        Me.StatusLine.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.StatusLine.Size = New System.Drawing.Size(932, 21)
+        Me.StatusLine.TabIndex = 4
+        Me.StatusLine.Text = StringTable.GetString379()
+        '
+        'StatusMessageLabel
+        '
+        Me.StatusMessageLabel.Name = StringTable.GetString380()
+        Me.StatusMessageLabel.Size = New System.Drawing.Size(39, 16)
+        Me.StatusMessageLabel.Text = StringTable.GetString351()
+        '
+        'ProgressLabel
+        '
+        Me.ProgressLabel.Name = StringTable.GetString381()
+        Me.ProgressLabel.Size = New System.Drawing.Size(10, 16)
+        Me.ProgressLabel.Text = StringTable.GetString244()
+        '
+        'CountLabel
+        '
+        Me.CountLabel.Name = StringTable.GetString382()
+        Me.CountLabel.Size = New System.Drawing.Size(29, 16)
+        Me.CountLabel.Text = StringTable.GetString265()
+        '
+        'ButtonLayoutPanel
+        '
+        Me.ButtonLayoutPanel.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.[Single]
+        Me.ButtonLayoutPanel.ColumnCount = 1
+        Me.ButtonLayoutPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.ButtonLayoutPanel.Location = New System.Drawing.Point(0, 0)
+        Me.ButtonLayoutPanel.Name = StringTable.GetString383()
+        Me.ButtonLayoutPanel.RowCount = 3
+        Me.ButtonLayoutPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
+        Me.ButtonLayoutPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
+        Me.ButtonLayoutPanel.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
+        Me.ButtonLayoutPanel.Size = New System.Drawing.Size(200, 100)
+        Me.ButtonLayoutPanel.TabIndex = 0
+        '
+        'PreviewPanel
+        '
+        Me.PreviewPanel.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.PreviewPanel.BackColor = System.Drawing.Color.LightYellow
+        Me.PreviewPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PreviewPanel.Controls.Add(Me.PreviewLabel)
+        Me.PreviewPanel.Controls.Add(Me.StopButton)
+        Me.PreviewPanel.Controls.Add(Me.ProgressBar)
+        Me.PreviewPanel.Location = New System.Drawing.Point(258, 281)
+        Me.PreviewPanel.Name = StringTable.GetString384()
+        Me.PreviewPanel.Size = New System.Drawing.Size(420, 80)
+        Me.PreviewPanel.TabIndex = 118
+        Me.PreviewPanel.Visible = False
+        '
+        'PreviewLabel
+        '
+        Me.PreviewLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.PreviewLabel.Location = New System.Drawing.Point(11, 9)
+        Me.PreviewLabel.Name = StringTable.GetString385()
+        Me.PreviewLabel.Size = New System.Drawing.Size(399, 34)
+        Me.PreviewLabel.TabIndex = 5
+        Me.PreviewLabel.Text = StringTable.GetString13()
+        Me.PreviewLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.PreviewLabel.UseCompatibleTextRendering = True
+        '
+        'StopButton
+        '
+        Me.StopButton.Location = New System.Drawing.Point(325, 49)
+        Me.StopButton.Name = StringTable.GetString386()
+        Me.StopButton.Size = New System.Drawing.Size(85, 23)
+        Me.StopButton.TabIndex = 4
+        Me.StopButton.Text = StringTable.GetString387()
+        Me.StopButton.UseVisualStyleBackColor = True
+        '
+        'ProgressBar
+        '
+        Me.ProgressBar.Location = New System.Drawing.Point(11, 49)
+        Me.ProgressBar.Name = StringTable.GetString388()
+        Me.ProgressBar.Size = New System.Drawing.Size(308, 23)
+        Me.ProgressBar.TabIndex = 3
+        '
+        'OptionsPanel
+        '
+        Me.OptionsPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.OptionsPanel.Controls.Add(Me.Label3)
+        Me.OptionsPanel.Controls.Add(Me.Label8)
+        Me.OptionsPanel.Location = New System.Drawing.Point(381, 297)
+        Me.OptionsPanel.Name = StringTable.GetString54()
+        Me.OptionsPanel.Size = New System.Drawing.Size(175, 48)
+        Me.OptionsPanel.TabIndex = 120
+        Me.OptionsPanel.Visible = False
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.BackColor = System.Drawing.Color.Transparent
+        Me.Label3.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!)
+        Me.Label3.ForeColor = System.Drawing.Color.Black
+        Me.Label3.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label3.Location = New System.Drawing.Point(50, 17)
+        Me.Label3.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.Label3.Name = StringTable.GetString389()
+        Me.Label3.Size = New System.Drawing.Size(79, 13)
+        Me.Label3.TabIndex = 60
+        Me.Label3.Text = StringTable.GetString56()
+        '
+        'Label8
+        '
+        Me.Label8.BackColor = System.Drawing.Color.White
+        Me.Label8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label8.Image = CType(resources.GetObject(StringTable.GetString57()), System.Drawing.Image)
+        Me.Label8.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.Label8.Location = New System.Drawing.Point(3, 3)
+        Me.Label8.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.Label8.Name = StringTable.GetString10()
+        Me.Label8.Size = New System.Drawing.Size(40, 39)
+        Me.Label8.TabIndex = 59
+        '
+        'MainForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.ClientSize = New System.Drawing.Size(936, 643)
+        Me.Controls.Add(Me.OptionsPanel)
+        Me.Controls.Add(Me.PreviewPanel)
+        Me.Controls.Add(Me.HeaderPanel)
+        Me.DoubleBuffered = True
+        Me.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Icon = CType(resources.GetObject(StringTable.GetString390()), System.Drawing.Icon)
+        Me.IsMdiContainer = True
+        MyBase.MainMenuStrip = Me.MainMenuStrip
+        Me.Name = StringTable.GetString391()
+        Me.Padding = New System.Windows.Forms.Padding(1)
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = StringTable.GetString392()
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.ListContextMenu.ResumeLayout(False)
+        Me.ToolsContextMenu.ResumeLayout(False)
+        Me.HeaderPanel.ResumeLayout(False)
+        Me.MainLayoutPanel.ResumeLayout(False)
+        Me.MainLayoutPanel.PerformLayout()
+        Me.MenuToolStrip.ResumeLayout(False)
+        Me.MenuToolStrip.PerformLayout()
+        Me.ListLayoutPanel.ResumeLayout(False)
+        Me.ToolbarPanel.ResumeLayout(False)
+        Me.ContentPanel.ResumeLayout(False)
+        Me.FooterPanel.ResumeLayout(False)
+        Me.FooterPanel.PerformLayout()
+        Me.MainMenuStrip.ResumeLayout(False)
+        Me.MainMenuStrip.PerformLayout()
+        Me.StatusLine.ResumeLayout(False)
+        Me.StatusLine.PerformLayout()
+        Me.PreviewPanel.ResumeLayout(False)
+        Me.OptionsPanel.ResumeLayout(False)
+        Me.OptionsPanel.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class
+End Namespace
