@@ -72,7 +72,37 @@ Partial Public Class MainForm
         FileListView.EndUpdate()
     End Sub
 
-    Private Sub OnAddFilesClick(sender As Object, e As EventArgs)
+    ''' <summary>
+    ''' Shows the busy panel above the other controls, with the progress bar back at zero.
+    ''' </summary>
+    Sub EnterBusyMode()
+        ProgressBar.Value = 0
+        PreviewPanel.Visible = True
+        PreviewPanel.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' Hides the busy panel again.
+    ''' </summary>
+    Sub ExitBusyMode()
+        PreviewPanel.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Adds a row for each file in _selectedFiles: its name, its full path and an empty status.
+    ''' The row's Name is the full path, so a file already in the list is not added again. The
+    ''' progress bar moves one step per file.
+    ''' </summary>
+    Sub LoadSelectedFiles()
+        For Each selectedFile As String In _selectedFiles
+            If Not FileListView.Items.ContainsKey(selectedFile) Then
+                FileListView.Items.Add(selectedFile, IO.Path.GetFileName(selectedFile), 0).SubItems.AddRange({selectedFile, String.Empty})
+            End If
+            ProgressBar.Increment(1)
+        Next
+    End Sub
+
+    Private Sub OnAddFilesClick(sender As Object, e As EventArgs) Handles AddFilesButton.Click, AboutMenuItem.Click
         Try
             InputFileDialog.Multiselect = True
             InputFileDialog.Filter = StringTable.GetString71
@@ -94,9 +124,9 @@ Partial Public Class MainForm
             ExitBusyMode()
         Catch ex As Exception
 
-            ' Any failure while picking or loading files is shown in the error label instead of
+            ' Any failure while picking or loading files is shown in the status line instead of
             ' being thrown out of the click handler.
-            ErrorLabel.Text = ex.Message
+            CountLabel.Text = ex.Message
         End Try
     End Sub
     Dim _isLoaded As Boolean = False
@@ -129,85 +159,55 @@ Partial Public Class MainForm
     Private _components As System.ComponentModel.IContainer
 
     Friend WithEvents InputFileDialog As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents _folderBrowseDialog As System.Windows.Forms.FolderBrowserDialog
-    Friend WithEvents _colorPickDialog As System.Windows.Forms.ColorDialog
-    Friend WithEvents _pollTimer As System.Windows.Forms.Timer
-    Friend WithEvents _replaceContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents OutputFolderDialog As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents AccentColorDialog As System.Windows.Forms.ColorDialog
+    Friend WithEvents RefreshTimer As System.Windows.Forms.Timer
+    Friend WithEvents ListContextMenu As System.Windows.Forms.ContextMenuStrip
 
-    Friend WithEvents _replacePmMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _replaceTcMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _replaceMlbMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _findContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents _findMenuPmItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _findMenuTcItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _findMenuAdItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _findMenuAlItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _findMenuMlbItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _findMenuAcItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _backgroundWorker As System.ComponentModel.BackgroundWorker
-    Friend WithEvents _myBackgroundWorker As System.ComponentModel.BackgroundWorker
-    Friend WithEvents _mainPanel As System.Windows.Forms.Panel
-    Friend WithEvents _mainTableLayout As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents _mainMenuStrip As System.Windows.Forms.MenuStrip
-    Friend WithEvents _fileMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _addFilesMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _addFolderMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _fileMenuSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _exitMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _toolsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _startFindReplaceMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _toolsMenuItemOne As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _toolsMenuItemThree As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _activateMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _toolsMenuSeparatorNine As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _toolsMenuItemFour As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _statusStrip As System.Windows.Forms.StatusStrip
-    Friend WithEvents _statusLabelOne As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents _statusLabelTwo As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents _statusLabel As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents _processButton As System.Windows.Forms.Button
-    Friend WithEvents _optionsTableLayout As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents _optionsPanelTwo As System.Windows.Forms.Panel
-    Friend WithEvents _optionsLabelOne As System.Windows.Forms.Label
-    Friend WithEvents _filesPanel As System.Windows.Forms.Panel
-    Friend WithEvents _optionsLabelTwo As System.Windows.Forms.Label
+    Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ClearMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RenameMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RefreshMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScanWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ExportWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents HeaderPanel As System.Windows.Forms.Panel
+    Friend WithEvents MainLayoutPanel As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents MainMenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents OptionsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SettingsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LogMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UndoMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RedoMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectAllMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ViewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusLine As System.Windows.Forms.StatusStrip
+    Friend WithEvents StatusMessageLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ProgressLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents CountLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StartButton As System.Windows.Forms.Button
+    Friend WithEvents ListLayoutPanel As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents FooterPanel As System.Windows.Forms.Panel
+    Friend WithEvents TitleLabel As System.Windows.Forms.Label
+    Friend WithEvents ContentPanel As System.Windows.Forms.Panel
+    Friend WithEvents StatusLabel As System.Windows.Forms.Label
     Friend WithEvents FileListView As System.Windows.Forms.ListView
-    Friend WithEvents _fileColumnFour As System.Windows.Forms.ColumnHeader
-    Friend WithEvents _fileColumnSix As System.Windows.Forms.ColumnHeader
-    Friend WithEvents _fileColumnSeven As System.Windows.Forms.ColumnHeader
-    Friend WithEvents _processOptionsTable As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents _optionsPanelOne As System.Windows.Forms.Panel
-    Friend WithEvents _progressWorker As System.ComponentModel.BackgroundWorker
-    Friend WithEvents _processPanel As System.Windows.Forms.Panel
-    Friend WithEvents _processStatusLabel As System.Windows.Forms.Label
-    Friend WithEvents _stopButton As System.Windows.Forms.Button
-    Friend WithEvents _progressBar As System.Windows.Forms.ProgressBar
-    Friend WithEvents _optionsListBox As System.Windows.Forms.ListBox
-    Friend WithEvents _menuToolStrip As System.Windows.Forms.ToolStrip
-    Friend WithEvents _addFilesButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _addFolderButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _removeSelectedButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _clearFileListButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _separator10 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _openTargetButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _separator11 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _settingsButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _separator12 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _selectCommandSplitButton As System.Windows.Forms.ToolStripSplitButton
-    Friend WithEvents _acceptRejectTrackMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _removeObjectsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator14 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _changePageSetupMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _splitPagesMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator15 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _convertButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _separator13 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _optionButton As System.Windows.Forms.Button
-    Friend WithEvents _removeHeaderFooterMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _mergeAllFilesMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _filesLabel As System.Windows.Forms.Label
-    Friend WithEvents _optionsPanel As System.Windows.Forms.Panel
-    Friend WithEvents _label3 As System.Windows.Forms.Label
-    Friend WithEvents _label8 As System.Windows.Forms.Label
+    Friend WithEvents NameColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents SizeColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents DateColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ButtonLayoutPanel As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ToolbarPanel As System.Windows.Forms.Panel
+    Friend WithEvents ThumbnailWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents PreviewPanel As System.Windows.Forms.Panel
 End Class
 End Namespace
