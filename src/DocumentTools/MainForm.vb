@@ -96,7 +96,7 @@ Partial Public Class MainForm
     Sub LoadSelectedFiles()
         For Each selectedFile As String In _selectedFiles
             If Not FileListView.Items.ContainsKey(selectedFile) Then
-                FileListView.Items.Add(selectedFile, IO.Path.GetFileName(selectedFile), 0).SubItems.AddRange({selectedFile, String.Empty})
+                FileListView.Items.Add(selectedFile, IO.Path.GetFileName(selectedFile), -1).SubItems.AddRange({selectedFile, String.Empty})
             End If
             ProgressBar.Increment(1)
         Next
