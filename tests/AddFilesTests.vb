@@ -38,6 +38,14 @@ Public Class AddFilesTests
         Assert.Equal(status, _form.CountLabel.Text)
     End Sub
 
+    <Fact>
+    Sub AFailedLoadLeavesBusyModeAndShowsWhyInTheStatusLine()
+        AddHandler _form.PreviewLabel.TextChanged, Sub() Throw New IOException("unreadable")
+        PickFiles("a.docx")
+        Assert.False(_form.PreviewPanel.Visible)
+        Assert.Equal("unreadable", _form.CountLabel.Text)
+    End Sub
+
     ''' <summary>
     ''' Makes the named files in the test's folder, clicks Add Files and picks them, in name
     ''' order; with no names it cancels the dialog.

@@ -63,13 +63,17 @@ Partial Public Class MainForm
         PreviewLabel.Text = StringTable.GetString70
         ' Lets the preview label repaint before the list load holds up the UI thread.
         Application.DoEvents()
-        ' Repainting is suspended while many items are added, then resumed by EndUpdate below.
+        ' Repainting is suspended while many items are added, then resumed by EndUpdate below,
+        ' also when loading fails.
         FileListView.BeginUpdate()
-        If _selectedFiles.Length > 0 Then
-            LoadSelectedFiles()
-            _selectedFiles = Nothing
-        End If
-        FileListView.EndUpdate()
+        Try
+            If _selectedFiles.Length > 0 Then
+                LoadSelectedFiles()
+                _selectedFiles = Nothing
+            End If
+        Finally
+            FileListView.EndUpdate()
+        End Try
     End Sub
 
     ''' <summary>
@@ -118,7 +122,7 @@ Partial Public Class MainForm
             ' The progress bar gets one step per selected file. For example, 12 files give a
             ' Maximum of 12.
             _progressBar.Maximum = _selectedFiles.Length
-            ' Busy mode is entered before the list reload and left after it.
+            ' Busy mode is entered before the list reload and left after it, or in the Catch below.
             EnterBusyMode()
             ResetFileListView()
             ExitBusyMode()
@@ -127,6 +131,7 @@ Partial Public Class MainForm
             ' Any failure while picking or loading files is shown in the status line instead of
             ' being thrown out of the click handler.
             CountLabel.Text = ex.Message
+            ExitBusyMode()
         End Try
     End Sub
     Dim _isLoaded As Boolean = False
