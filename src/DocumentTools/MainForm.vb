@@ -121,7 +121,7 @@ Partial Public Class MainForm
 
             ' The progress bar gets one step per selected file. For example, 12 files give a
             ' Maximum of 12.
-            _progressBar.Maximum = _selectedFiles.Length
+            ProgressBar.Maximum = _selectedFiles.Length
             ' Busy mode is entered before the list reload and left after it, or in the Catch below.
             EnterBusyMode()
             ResetFileListView()
