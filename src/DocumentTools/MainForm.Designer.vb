@@ -15,17 +15,17 @@ Partial Class MainForm
         Me.OutputFolderDialog = New System.Windows.Forms.FolderBrowserDialog()
         Me.AccentColorDialog = New System.Windows.Forms.ColorDialog()
         Me.RefreshTimer = New System.Windows.Forms.Timer(Me._components)
-        Me.ListContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SaveMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolsContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.ClearMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CopyMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PasteMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RenameMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DeleteMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RefreshMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReplaceContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.ReplaceParagraphMarkMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReplaceTabCharacterMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReplaceManualLineBreakMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FindContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.FindParagraphMarkMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FindTabCharacterMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FindAnyDigitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FindAnyLetterMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FindManualLineBreakMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FindAnyCharacterMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ScanWorker = New System.ComponentModel.BackgroundWorker()
         Me.ExportWorker = New System.ComponentModel.BackgroundWorker()
         Me.HeaderPanel = New System.Windows.Forms.Panel()
@@ -66,18 +66,18 @@ Partial Class MainForm
         Me.FilesLabel = New System.Windows.Forms.Label()
         Me.TitleLabel = New System.Windows.Forms.Label()
         Me.MainMenuStrip = New System.Windows.Forms.MenuStrip()
-        Me.OptionsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AddFilesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AddFolderMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileSeparator = New System.Windows.Forms.ToolStripSeparator()
-        Me.SettingsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.LogMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ReportMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.UndoMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RedoMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SelectAllMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EditSeparator = New System.Windows.Forms.ToolStripSeparator()
-        Me.ViewMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StartConversionMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ShowHelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ActivateMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusLine = New System.Windows.Forms.StatusStrip()
         Me.StatusMessageLabel = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ProgressLabel = New System.Windows.Forms.ToolStripStatusLabel()
@@ -91,8 +91,8 @@ Partial Class MainForm
         Me.OptionsPanel = New System.Windows.Forms.Panel()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
-        Me.ListContextMenu.SuspendLayout()
-        Me.ToolsContextMenu.SuspendLayout()
+        Me.ReplaceContextMenu.SuspendLayout()
+        Me.FindContextMenu.SuspendLayout()
         Me.HeaderPanel.SuspendLayout()
         Me.MainLayoutPanel.SuspendLayout()
         Me.MenuToolStrip.SuspendLayout()
@@ -115,75 +115,75 @@ Partial Class MainForm
         '
         Me.RefreshTimer.Interval = 3000
         '
-        'ListContextMenu
+        'ReplaceContextMenu
         '
-        Me.ListContextMenu.Font = New System.Drawing.Font(StringTable.GetString280(), 9.0!)
-        Me.ListContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.SaveMenuItem, Me.ExitMenuItem})
-        Me.ListContextMenu.Name = StringTable.GetString281()
-        Me.ListContextMenu.ShowImageMargin = False
-        Me.ListContextMenu.Size = New System.Drawing.Size(150, 70)
+        Me.ReplaceContextMenu.Font = New System.Drawing.Font(StringTable.GetString280(), 9.0!)
+        Me.ReplaceContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReplaceParagraphMarkMenuItem, Me.ReplaceTabCharacterMenuItem, Me.ReplaceManualLineBreakMenuItem})
+        Me.ReplaceContextMenu.Name = StringTable.GetString281()
+        Me.ReplaceContextMenu.ShowImageMargin = False
+        Me.ReplaceContextMenu.Size = New System.Drawing.Size(150, 70)
         '
-        'FileMenuItem
+        'ReplaceParagraphMarkMenuItem
         '
-        Me.FileMenuItem.Name = StringTable.GetString282()
-        Me.FileMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.FileMenuItem.Text = StringTable.GetString283()
+        Me.ReplaceParagraphMarkMenuItem.Name = StringTable.GetString282()
+        Me.ReplaceParagraphMarkMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me.ReplaceParagraphMarkMenuItem.Text = StringTable.GetString283()
         '
-        'SaveMenuItem
+        'ReplaceTabCharacterMenuItem
         '
-        Me.SaveMenuItem.Name = StringTable.GetString284()
-        Me.SaveMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.SaveMenuItem.Text = StringTable.GetString285()
+        Me.ReplaceTabCharacterMenuItem.Name = StringTable.GetString284()
+        Me.ReplaceTabCharacterMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me.ReplaceTabCharacterMenuItem.Text = StringTable.GetString285()
         '
-        'ExitMenuItem
+        'ReplaceManualLineBreakMenuItem
         '
-        Me.ExitMenuItem.Name = StringTable.GetString286()
-        Me.ExitMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.ExitMenuItem.Text = StringTable.GetString287()
+        Me.ReplaceManualLineBreakMenuItem.Name = StringTable.GetString286()
+        Me.ReplaceManualLineBreakMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me.ReplaceManualLineBreakMenuItem.Text = StringTable.GetString287()
         '
-        'ToolsContextMenu
+        'FindContextMenu
         '
-        Me.ToolsContextMenu.Font = New System.Drawing.Font(StringTable.GetString280(), 8.25!)
-        Me.ToolsContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ClearMenuItem, Me.CopyMenuItem, Me.PasteMenuItem, Me.RenameMenuItem, Me.DeleteMenuItem, Me.RefreshMenuItem})
-        Me.ToolsContextMenu.Name = StringTable.GetString281()
-        Me.ToolsContextMenu.ShowImageMargin = False
-        Me.ToolsContextMenu.Size = New System.Drawing.Size(147, 136)
+        Me.FindContextMenu.Font = New System.Drawing.Font(StringTable.GetString280(), 8.25!)
+        Me.FindContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FindParagraphMarkMenuItem, Me.FindTabCharacterMenuItem, Me.FindAnyDigitMenuItem, Me.FindAnyLetterMenuItem, Me.FindManualLineBreakMenuItem, Me.FindAnyCharacterMenuItem})
+        Me.FindContextMenu.Name = StringTable.GetString281()
+        Me.FindContextMenu.ShowImageMargin = False
+        Me.FindContextMenu.Size = New System.Drawing.Size(147, 136)
         '
-        'ClearMenuItem
+        'FindParagraphMarkMenuItem
         '
-        Me.ClearMenuItem.Name = StringTable.GetString288()
-        Me.ClearMenuItem.Size = New System.Drawing.Size(146, 22)
-        Me.ClearMenuItem.Text = StringTable.GetString283()
+        Me.FindParagraphMarkMenuItem.Name = StringTable.GetString288()
+        Me.FindParagraphMarkMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me.FindParagraphMarkMenuItem.Text = StringTable.GetString283()
         '
-        'CopyMenuItem
+        'FindTabCharacterMenuItem
         '
-        Me.CopyMenuItem.Name = StringTable.GetString289()
-        Me.CopyMenuItem.Size = New System.Drawing.Size(146, 22)
-        Me.CopyMenuItem.Text = StringTable.GetString285()
+        Me.FindTabCharacterMenuItem.Name = StringTable.GetString289()
+        Me.FindTabCharacterMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me.FindTabCharacterMenuItem.Text = StringTable.GetString285()
         '
-        'PasteMenuItem
+        'FindAnyDigitMenuItem
         '
-        Me.PasteMenuItem.Name = StringTable.GetString290()
-        Me.PasteMenuItem.Size = New System.Drawing.Size(146, 22)
-        Me.PasteMenuItem.Text = StringTable.GetString291()
+        Me.FindAnyDigitMenuItem.Name = StringTable.GetString290()
+        Me.FindAnyDigitMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me.FindAnyDigitMenuItem.Text = StringTable.GetString291()
         '
-        'RenameMenuItem
+        'FindAnyLetterMenuItem
         '
-        Me.RenameMenuItem.Name = StringTable.GetString292()
-        Me.RenameMenuItem.Size = New System.Drawing.Size(146, 22)
-        Me.RenameMenuItem.Text = StringTable.GetString293()
+        Me.FindAnyLetterMenuItem.Name = StringTable.GetString292()
+        Me.FindAnyLetterMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me.FindAnyLetterMenuItem.Text = StringTable.GetString293()
         '
-        'DeleteMenuItem
+        'FindManualLineBreakMenuItem
         '
-        Me.DeleteMenuItem.Name = StringTable.GetString294()
-        Me.DeleteMenuItem.Size = New System.Drawing.Size(146, 22)
-        Me.DeleteMenuItem.Text = StringTable.GetString287()
+        Me.FindManualLineBreakMenuItem.Name = StringTable.GetString294()
+        Me.FindManualLineBreakMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me.FindManualLineBreakMenuItem.Text = StringTable.GetString287()
         '
-        'RefreshMenuItem
+        'FindAnyCharacterMenuItem
         '
-        Me.RefreshMenuItem.Name = StringTable.GetString295()
-        Me.RefreshMenuItem.Size = New System.Drawing.Size(146, 22)
-        Me.RefreshMenuItem.Text = StringTable.GetString296()
+        Me.FindAnyCharacterMenuItem.Name = StringTable.GetString295()
+        Me.FindAnyCharacterMenuItem.Size = New System.Drawing.Size(146, 22)
+        Me.FindAnyCharacterMenuItem.Text = StringTable.GetString296()
         '
         'HeaderPanel
         '
@@ -549,7 +549,7 @@ Partial Class MainForm
         '
         Me.MainMenuStrip.BackColor = System.Drawing.Color.Transparent
         Me.MainMenuStrip.Font = New System.Drawing.Font(StringTable.GetString280(), 9.0!)
-        Me.MainMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OptionsMenuItem, Me.LogMenuItem, Me.UndoMenuItem})
+        Me.MainMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.ToolsMenuItem, Me.HelpMenuItem})
         Me.MainMenuStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
         Me.MainMenuStrip.Location = New System.Drawing.Point(1, 1)
         Me.MainMenuStrip.Name = StringTable.GetString358()
@@ -557,78 +557,78 @@ Partial Class MainForm
         Me.MainMenuStrip.TabIndex = 5
         Me.MainMenuStrip.Text = StringTable.GetString359()
         '
-        'OptionsMenuItem
+        'FileMenuItem
         '
-        Me.OptionsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutMenuItem, Me.HelpMenuItem, Me.FileSeparator, Me.SettingsMenuItem})
-        Me.OptionsMenuItem.Name = StringTable.GetString360()
-        Me.OptionsMenuItem.Size = New System.Drawing.Size(37, 18)
-        Me.OptionsMenuItem.Text = StringTable.GetString361()
+        Me.FileMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddFilesMenuItem, Me.AddFolderMenuItem, Me.FileSeparator, Me.ExitMenuItem})
+        Me.FileMenuItem.Name = StringTable.GetString360()
+        Me.FileMenuItem.Size = New System.Drawing.Size(37, 18)
+        Me.FileMenuItem.Text = StringTable.GetString361()
         '
-        'AboutMenuItem
+        'AddFilesMenuItem
         '
-        Me.AboutMenuItem.Name = StringTable.GetString362()
-        Me.AboutMenuItem.Size = New System.Drawing.Size(187, 22)
-        Me.AboutMenuItem.Text = StringTable.GetString363()
+        Me.AddFilesMenuItem.Name = StringTable.GetString362()
+        Me.AddFilesMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me.AddFilesMenuItem.Text = StringTable.GetString363()
         '
-        'HelpMenuItem
+        'AddFolderMenuItem
         '
-        Me.HelpMenuItem.Name = StringTable.GetString364()
-        Me.HelpMenuItem.Size = New System.Drawing.Size(187, 22)
-        Me.HelpMenuItem.Text = StringTable.GetString365()
+        Me.AddFolderMenuItem.Name = StringTable.GetString364()
+        Me.AddFolderMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me.AddFolderMenuItem.Text = StringTable.GetString365()
         '
         'FileSeparator
         '
         Me.FileSeparator.Name = StringTable.GetString366()
         Me.FileSeparator.Size = New System.Drawing.Size(184, 6)
         '
-        'SettingsMenuItem
+        'ExitMenuItem
         '
-        Me.SettingsMenuItem.Name = StringTable.GetString367()
-        Me.SettingsMenuItem.Size = New System.Drawing.Size(187, 22)
-        Me.SettingsMenuItem.Text = StringTable.GetString368()
+        Me.ExitMenuItem.Name = StringTable.GetString367()
+        Me.ExitMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me.ExitMenuItem.Text = StringTable.GetString368()
         '
-        'LogMenuItem
+        'ToolsMenuItem
         '
-        Me.LogMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReportMenuItem})
-        Me.LogMenuItem.Name = StringTable.GetString369()
-        Me.LogMenuItem.Size = New System.Drawing.Size(46, 18)
-        Me.LogMenuItem.Text = StringTable.GetString370()
+        Me.ToolsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StartConversionMenuItem})
+        Me.ToolsMenuItem.Name = StringTable.GetString369()
+        Me.ToolsMenuItem.Size = New System.Drawing.Size(46, 18)
+        Me.ToolsMenuItem.Text = StringTable.GetString370()
         '
-        'ReportMenuItem
+        'StartConversionMenuItem
         '
-        Me.ReportMenuItem.Name = StringTable.GetString371()
-        Me.ReportMenuItem.Size = New System.Drawing.Size(161, 22)
-        Me.ReportMenuItem.Text = StringTable.GetString334()
+        Me.StartConversionMenuItem.Name = StringTable.GetString371()
+        Me.StartConversionMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.StartConversionMenuItem.Text = StringTable.GetString334()
         '
-        'UndoMenuItem
+        'HelpMenuItem
         '
-        Me.UndoMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RedoMenuItem, Me.SelectAllMenuItem, Me.EditSeparator, Me.ViewMenuItem})
-        Me.UndoMenuItem.Name = StringTable.GetString372()
-        Me.UndoMenuItem.Size = New System.Drawing.Size(44, 18)
-        Me.UndoMenuItem.Text = StringTable.GetString373()
+        Me.HelpMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShowHelpMenuItem, Me.ActivateMenuItem, Me.HelpSeparator, Me.AboutMenuItem})
+        Me.HelpMenuItem.Name = StringTable.GetString372()
+        Me.HelpMenuItem.Size = New System.Drawing.Size(44, 18)
+        Me.HelpMenuItem.Text = StringTable.GetString373()
         '
-        'RedoMenuItem
+        'ShowHelpMenuItem
         '
-        Me.RedoMenuItem.Name = StringTable.GetString374()
-        Me.RedoMenuItem.Size = New System.Drawing.Size(129, 22)
-        Me.RedoMenuItem.Text = StringTable.GetString373()
+        Me.ShowHelpMenuItem.Name = StringTable.GetString374()
+        Me.ShowHelpMenuItem.Size = New System.Drawing.Size(129, 22)
+        Me.ShowHelpMenuItem.Text = StringTable.GetString373()
         '
-        'SelectAllMenuItem
+        'ActivateMenuItem
         '
-        Me.SelectAllMenuItem.Name = StringTable.GetString375()
-        Me.SelectAllMenuItem.Size = New System.Drawing.Size(129, 22)
-        Me.SelectAllMenuItem.Text = StringTable.GetString376()
+        Me.ActivateMenuItem.Name = StringTable.GetString375()
+        Me.ActivateMenuItem.Size = New System.Drawing.Size(129, 22)
+        Me.ActivateMenuItem.Text = StringTable.GetString376()
         '
-        'EditSeparator
+        'HelpSeparator
         '
-        Me.EditSeparator.Name = StringTable.GetString377()
-        Me.EditSeparator.Size = New System.Drawing.Size(126, 6)
+        Me.HelpSeparator.Name = StringTable.GetString377()
+        Me.HelpSeparator.Size = New System.Drawing.Size(126, 6)
         '
-        'ViewMenuItem
+        'AboutMenuItem
         '
-        Me.ViewMenuItem.Name = StringTable.GetString378()
-        Me.ViewMenuItem.Size = New System.Drawing.Size(129, 22)
-        Me.ViewMenuItem.Text = StringTable.GetString36()
+        Me.AboutMenuItem.Name = StringTable.GetString378()
+        Me.AboutMenuItem.Size = New System.Drawing.Size(129, 22)
+        Me.AboutMenuItem.Text = StringTable.GetString36()
         '
         'StatusLine
         '
@@ -771,8 +771,8 @@ Partial Class MainForm
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = StringTable.GetString392()
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
-        Me.ListContextMenu.ResumeLayout(False)
-        Me.ToolsContextMenu.ResumeLayout(False)
+        Me.ReplaceContextMenu.ResumeLayout(False)
+        Me.FindContextMenu.ResumeLayout(False)
         Me.HeaderPanel.ResumeLayout(False)
         Me.MainLayoutPanel.ResumeLayout(False)
         Me.MainLayoutPanel.PerformLayout()

@@ -106,7 +106,7 @@ Partial Public Class MainForm
         Next
     End Sub
 
-    Private Sub OnAddFilesClick(sender As Object, e As EventArgs) Handles AddFilesButton.Click, AboutMenuItem.Click
+    Private Sub OnAddFilesClick(sender As Object, e As EventArgs) Handles AddFilesButton.Click, AddFilesMenuItem.Click
         Try
             InputFileDialog.Multiselect = True
             InputFileDialog.Filter = StringTable.GetString71
@@ -167,35 +167,35 @@ Partial Public Class MainForm
     Friend WithEvents OutputFolderDialog As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents AccentColorDialog As System.Windows.Forms.ColorDialog
     Friend WithEvents RefreshTimer As System.Windows.Forms.Timer
-    Friend WithEvents ListContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ReplaceContextMenu As System.Windows.Forms.ContextMenuStrip
 
-    Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SaveMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolsContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ClearMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CopyMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PasteMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RenameMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DeleteMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RefreshMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReplaceParagraphMarkMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReplaceTabCharacterMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReplaceManualLineBreakMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FindContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents FindParagraphMarkMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FindTabCharacterMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FindAnyDigitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FindAnyLetterMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FindManualLineBreakMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FindAnyCharacterMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ScanWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents ExportWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents HeaderPanel As System.Windows.Forms.Panel
     Friend WithEvents MainLayoutPanel As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents MainMenuStrip As System.Windows.Forms.MenuStrip
-    Friend WithEvents OptionsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddFilesMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddFolderMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SettingsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LogMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ReportMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents UndoMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RedoMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SelectAllMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EditSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ViewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StartConversionMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowHelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ActivateMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusLine As System.Windows.Forms.StatusStrip
     Friend WithEvents StatusMessageLabel As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ProgressLabel As System.Windows.Forms.ToolStripStatusLabel
