@@ -31,7 +31,7 @@ Partial Public Class MainForm
    Friend WithEvents Separator15 As System.Windows.Forms.ToolStripSeparator
    Friend WithEvents ConvertButton As System.Windows.Forms.ToolStripButton
    Friend WithEvents Separator13 As System.Windows.Forms.ToolStripSeparator
-   Friend WithEvents OptionButton As System.Windows.Forms.Button
+   Friend WithEvents OpenTargetFolderButton As System.Windows.Forms.Button
    Friend WithEvents RemoveHeaderFooterMenuItem As System.Windows.Forms.ToolStripMenuItem
    Friend WithEvents MergeAllFilesMenuItem As System.Windows.Forms.ToolStripMenuItem
    Friend WithEvents FilesLabel As System.Windows.Forms.Label

@@ -28,7 +28,7 @@ Partial Class MainForm
         Me.FindAnyCharacterMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ScanWorker = New System.ComponentModel.BackgroundWorker()
         Me.ExportWorker = New System.ComponentModel.BackgroundWorker()
-        Me.HeaderPanel = New System.Windows.Forms.Panel()
+        Me.MainPanel = New System.Windows.Forms.Panel()
         Me.MainLayoutPanel = New System.Windows.Forms.TableLayoutPanel()
         Me.MenuToolStrip = New System.Windows.Forms.ToolStrip()
         Me.AddFilesButton = New System.Windows.Forms.ToolStripButton()
@@ -52,19 +52,19 @@ Partial Class MainForm
         Me.ConvertButton = New System.Windows.Forms.ToolStripButton()
         Me.Separator13 = New System.Windows.Forms.ToolStripSeparator()
         Me.ListLayoutPanel = New System.Windows.Forms.TableLayoutPanel()
-        Me.OptionButton = New System.Windows.Forms.Button()
-        Me.ToolbarPanel = New System.Windows.Forms.Panel()
+        Me.OpenTargetFolderButton = New System.Windows.Forms.Button()
+        Me.OptionsListPanel = New System.Windows.Forms.Panel()
         Me.OptionsListBox = New System.Windows.Forms.ListBox()
         Me.StartButton = New System.Windows.Forms.Button()
         Me.FileListView = New System.Windows.Forms.ListView()
         Me.NameColumn = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
-        Me.SizeColumn = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
-        Me.DateColumn = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
-        Me.ContentPanel = New System.Windows.Forms.Panel()
-        Me.StatusLabel = New System.Windows.Forms.Label()
-        Me.FooterPanel = New System.Windows.Forms.Panel()
+        Me.PathColumn = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.StatusColumn = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.StepOnePanel = New System.Windows.Forms.Panel()
+        Me.StepOneLabel = New System.Windows.Forms.Label()
+        Me.StepTwoPanel = New System.Windows.Forms.Panel()
         Me.FilesLabel = New System.Windows.Forms.Label()
-        Me.TitleLabel = New System.Windows.Forms.Label()
+        Me.StepTwoLabel = New System.Windows.Forms.Label()
         Me.MainMenuStrip = New System.Windows.Forms.MenuStrip()
         Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AddFilesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -93,13 +93,13 @@ Partial Class MainForm
         Me.Label8 = New System.Windows.Forms.Label()
         Me.ReplaceContextMenu.SuspendLayout()
         Me.FindContextMenu.SuspendLayout()
-        Me.HeaderPanel.SuspendLayout()
+        Me.MainPanel.SuspendLayout()
         Me.MainLayoutPanel.SuspendLayout()
         Me.MenuToolStrip.SuspendLayout()
         Me.ListLayoutPanel.SuspendLayout()
-        Me.ToolbarPanel.SuspendLayout()
-        Me.ContentPanel.SuspendLayout()
-        Me.FooterPanel.SuspendLayout()
+        Me.OptionsListPanel.SuspendLayout()
+        Me.StepOnePanel.SuspendLayout()
+        Me.StepTwoPanel.SuspendLayout()
         Me.MainMenuStrip.SuspendLayout()
         Me.StatusLine.SuspendLayout()
         Me.PreviewPanel.SuspendLayout()
@@ -185,14 +185,14 @@ Partial Class MainForm
         Me.FindAnyCharacterMenuItem.Size = New System.Drawing.Size(146, 22)
         Me.FindAnyCharacterMenuItem.Text = StringTable.GetString296()
         '
-        'HeaderPanel
+        'MainPanel
         '
-        Me.HeaderPanel.Controls.Add(Me.MainLayoutPanel)
-        Me.HeaderPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.HeaderPanel.Location = New System.Drawing.Point(1, 1)
-        Me.HeaderPanel.Name = StringTable.GetString297()
-        Me.HeaderPanel.Size = New System.Drawing.Size(934, 641)
-        Me.HeaderPanel.TabIndex = 116
+        Me.MainPanel.Controls.Add(Me.MainLayoutPanel)
+        Me.MainPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MainPanel.Location = New System.Drawing.Point(1, 1)
+        Me.MainPanel.Name = StringTable.GetString297()
+        Me.MainPanel.Size = New System.Drawing.Size(934, 641)
+        Me.MainPanel.TabIndex = 116
         '
         'MainLayoutPanel
         '
@@ -203,8 +203,8 @@ Partial Class MainForm
         Me.MainLayoutPanel.Controls.Add(Me.MenuToolStrip, 0, 2)
         Me.MainLayoutPanel.Controls.Add(Me.ListLayoutPanel, 0, 5)
         Me.MainLayoutPanel.Controls.Add(Me.FileListView, 0, 3)
-        Me.MainLayoutPanel.Controls.Add(Me.ContentPanel, 0, 1)
-        Me.MainLayoutPanel.Controls.Add(Me.FooterPanel, 0, 4)
+        Me.MainLayoutPanel.Controls.Add(Me.StepOnePanel, 0, 1)
+        Me.MainLayoutPanel.Controls.Add(Me.StepTwoPanel, 0, 4)
         Me.MainLayoutPanel.Controls.Add(Me.MainMenuStrip, 0, 0)
         Me.MainLayoutPanel.Controls.Add(Me.StatusLine, 0, 6)
         Me.MainLayoutPanel.Dock = System.Windows.Forms.DockStyle.Fill
@@ -381,8 +381,8 @@ Partial Class MainForm
         Me.ListLayoutPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.ListLayoutPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 193.0!))
         Me.ListLayoutPanel.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 186.0!))
-        Me.ListLayoutPanel.Controls.Add(Me.OptionButton, 1, 0)
-        Me.ListLayoutPanel.Controls.Add(Me.ToolbarPanel, 0, 0)
+        Me.ListLayoutPanel.Controls.Add(Me.OpenTargetFolderButton, 1, 0)
+        Me.ListLayoutPanel.Controls.Add(Me.OptionsListPanel, 0, 0)
         Me.ListLayoutPanel.Controls.Add(Me.StartButton, 1, 0)
         Me.ListLayoutPanel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ListLayoutPanel.Location = New System.Drawing.Point(1, 555)
@@ -393,32 +393,32 @@ Partial Class MainForm
         Me.ListLayoutPanel.Size = New System.Drawing.Size(932, 63)
         Me.ListLayoutPanel.TabIndex = 1
         '
-        'OptionButton
+        'OpenTargetFolderButton
         '
-        Me.OptionButton.BackColor = System.Drawing.Color.Transparent
-        Me.OptionButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.OptionButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
-        Me.OptionButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
-        Me.OptionButton.Font = New System.Drawing.Font(StringTable.GetString280(), 10.0!, System.Drawing.FontStyle.Bold)
-        Me.OptionButton.ForeColor = System.Drawing.SystemColors.HotTrack
-        Me.OptionButton.Image = CType(resources.GetObject(StringTable.GetString337()), System.Drawing.Image)
-        Me.OptionButton.Location = New System.Drawing.Point(748, 2)
-        Me.OptionButton.Margin = New System.Windows.Forms.Padding(2)
-        Me.OptionButton.Name = StringTable.GetString338()
-        Me.OptionButton.Size = New System.Drawing.Size(182, 59)
-        Me.OptionButton.TabIndex = 2
-        Me.OptionButton.Text = StringTable.GetString315()
-        Me.OptionButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.OptionButton.UseVisualStyleBackColor = False
+        Me.OpenTargetFolderButton.BackColor = System.Drawing.Color.Transparent
+        Me.OpenTargetFolderButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.OpenTargetFolderButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me.OpenTargetFolderButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
+        Me.OpenTargetFolderButton.Font = New System.Drawing.Font(StringTable.GetString280(), 10.0!, System.Drawing.FontStyle.Bold)
+        Me.OpenTargetFolderButton.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.OpenTargetFolderButton.Image = CType(resources.GetObject(StringTable.GetString337()), System.Drawing.Image)
+        Me.OpenTargetFolderButton.Location = New System.Drawing.Point(748, 2)
+        Me.OpenTargetFolderButton.Margin = New System.Windows.Forms.Padding(2)
+        Me.OpenTargetFolderButton.Name = StringTable.GetString338()
+        Me.OpenTargetFolderButton.Size = New System.Drawing.Size(182, 59)
+        Me.OpenTargetFolderButton.TabIndex = 2
+        Me.OpenTargetFolderButton.Text = StringTable.GetString315()
+        Me.OpenTargetFolderButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.OpenTargetFolderButton.UseVisualStyleBackColor = False
         '
-        'ToolbarPanel
+        'OptionsListPanel
         '
-        Me.ToolbarPanel.Controls.Add(Me.OptionsListBox)
-        Me.ToolbarPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ToolbarPanel.Location = New System.Drawing.Point(3, 3)
-        Me.ToolbarPanel.Name = StringTable.GetString0()
-        Me.ToolbarPanel.Size = New System.Drawing.Size(547, 57)
-        Me.ToolbarPanel.TabIndex = 0
+        Me.OptionsListPanel.Controls.Add(Me.OptionsListBox)
+        Me.OptionsListPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.OptionsListPanel.Location = New System.Drawing.Point(3, 3)
+        Me.OptionsListPanel.Name = StringTable.GetString0()
+        Me.OptionsListPanel.Size = New System.Drawing.Size(547, 57)
+        Me.OptionsListPanel.TabIndex = 0
         '
         'OptionsListBox
         '
@@ -453,7 +453,7 @@ Partial Class MainForm
         'FileListView
         '
         Me.FileListView.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.FileListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.NameColumn, Me.SizeColumn, Me.DateColumn})
+        Me.FileListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.NameColumn, Me.PathColumn, Me.StatusColumn})
         Me.FileListView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.FileListView.Font = New System.Drawing.Font(StringTable.GetString280(), 9.0!)
         Me.FileListView.FullRowSelect = True
@@ -472,52 +472,52 @@ Partial Class MainForm
         Me.NameColumn.Text = StringTable.GetString349()
         Me.NameColumn.Width = 452
         '
-        'SizeColumn
+        'PathColumn
         '
-        Me.SizeColumn.Text = StringTable.GetString350()
-        Me.SizeColumn.Width = 244
+        Me.PathColumn.Text = StringTable.GetString350()
+        Me.PathColumn.Width = 244
         '
-        'DateColumn
+        'StatusColumn
         '
-        Me.DateColumn.Text = StringTable.GetString351()
-        Me.DateColumn.Width = 202
+        Me.StatusColumn.Text = StringTable.GetString351()
+        Me.StatusColumn.Width = 202
         '
-        'ContentPanel
+        'StepOnePanel
         '
-        Me.ContentPanel.BackColor = System.Drawing.Color.Transparent
-        Me.ContentPanel.Controls.Add(Me.StatusLabel)
-        Me.ContentPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ContentPanel.Location = New System.Drawing.Point(1, 24)
-        Me.ContentPanel.Margin = New System.Windows.Forms.Padding(0)
-        Me.ContentPanel.Name = StringTable.GetString352()
-        Me.ContentPanel.Size = New System.Drawing.Size(932, 23)
-        Me.ContentPanel.TabIndex = 48
+        Me.StepOnePanel.BackColor = System.Drawing.Color.Transparent
+        Me.StepOnePanel.Controls.Add(Me.StepOneLabel)
+        Me.StepOnePanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.StepOnePanel.Location = New System.Drawing.Point(1, 24)
+        Me.StepOnePanel.Margin = New System.Windows.Forms.Padding(0)
+        Me.StepOnePanel.Name = StringTable.GetString352()
+        Me.StepOnePanel.Size = New System.Drawing.Size(932, 23)
+        Me.StepOnePanel.TabIndex = 48
         '
-        'StatusLabel
+        'StepOneLabel
         '
-        Me.StatusLabel.BackColor = System.Drawing.Color.Transparent
-        Me.StatusLabel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.StatusLabel.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.StatusLabel.ForeColor = System.Drawing.Color.SlateGray
-        Me.StatusLabel.Location = New System.Drawing.Point(0, 0)
-        Me.StatusLabel.Name = StringTable.GetString353()
-        Me.StatusLabel.Size = New System.Drawing.Size(932, 23)
-        Me.StatusLabel.TabIndex = 72
-        Me.StatusLabel.Text = StringTable.GetString354()
-        Me.StatusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.StepOneLabel.BackColor = System.Drawing.Color.Transparent
+        Me.StepOneLabel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.StepOneLabel.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StepOneLabel.ForeColor = System.Drawing.Color.SlateGray
+        Me.StepOneLabel.Location = New System.Drawing.Point(0, 0)
+        Me.StepOneLabel.Name = StringTable.GetString353()
+        Me.StepOneLabel.Size = New System.Drawing.Size(932, 23)
+        Me.StepOneLabel.TabIndex = 72
+        Me.StepOneLabel.Text = StringTable.GetString354()
+        Me.StepOneLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'FooterPanel
+        'StepTwoPanel
         '
-        Me.FooterPanel.BackColor = System.Drawing.Color.Transparent
-        Me.MainLayoutPanel.SetColumnSpan(Me.FooterPanel, 2)
-        Me.FooterPanel.Controls.Add(Me.FilesLabel)
-        Me.FooterPanel.Controls.Add(Me.TitleLabel)
-        Me.FooterPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.FooterPanel.Location = New System.Drawing.Point(1, 531)
-        Me.FooterPanel.Margin = New System.Windows.Forms.Padding(0)
-        Me.FooterPanel.Name = StringTable.GetString355()
-        Me.FooterPanel.Size = New System.Drawing.Size(932, 23)
-        Me.FooterPanel.TabIndex = 47
+        Me.StepTwoPanel.BackColor = System.Drawing.Color.Transparent
+        Me.MainLayoutPanel.SetColumnSpan(Me.StepTwoPanel, 2)
+        Me.StepTwoPanel.Controls.Add(Me.FilesLabel)
+        Me.StepTwoPanel.Controls.Add(Me.StepTwoLabel)
+        Me.StepTwoPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.StepTwoPanel.Location = New System.Drawing.Point(1, 531)
+        Me.StepTwoPanel.Margin = New System.Windows.Forms.Padding(0)
+        Me.StepTwoPanel.Name = StringTable.GetString355()
+        Me.StepTwoPanel.Size = New System.Drawing.Size(932, 23)
+        Me.StepTwoPanel.TabIndex = 47
         '
         'FilesLabel
         '
@@ -532,18 +532,18 @@ Partial Class MainForm
         Me.FilesLabel.TabIndex = 72
         Me.FilesLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'TitleLabel
+        'StepTwoLabel
         '
-        Me.TitleLabel.BackColor = System.Drawing.Color.Transparent
-        Me.TitleLabel.Dock = System.Windows.Forms.DockStyle.Left
-        Me.TitleLabel.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TitleLabel.ForeColor = System.Drawing.Color.SlateGray
-        Me.TitleLabel.Location = New System.Drawing.Point(0, 0)
-        Me.TitleLabel.Name = StringTable.GetString13()
-        Me.TitleLabel.Size = New System.Drawing.Size(383, 23)
-        Me.TitleLabel.TabIndex = 71
-        Me.TitleLabel.Text = StringTable.GetString357()
-        Me.TitleLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.StepTwoLabel.BackColor = System.Drawing.Color.Transparent
+        Me.StepTwoLabel.Dock = System.Windows.Forms.DockStyle.Left
+        Me.StepTwoLabel.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StepTwoLabel.ForeColor = System.Drawing.Color.SlateGray
+        Me.StepTwoLabel.Location = New System.Drawing.Point(0, 0)
+        Me.StepTwoLabel.Name = StringTable.GetString13()
+        Me.StepTwoLabel.Size = New System.Drawing.Size(383, 23)
+        Me.StepTwoLabel.TabIndex = 71
+        Me.StepTwoLabel.Text = StringTable.GetString357()
+        Me.StepTwoLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'MainMenuStrip
         '
@@ -760,7 +760,7 @@ Partial Class MainForm
         Me.ClientSize = New System.Drawing.Size(936, 643)
         Me.Controls.Add(Me.OptionsPanel)
         Me.Controls.Add(Me.PreviewPanel)
-        Me.Controls.Add(Me.HeaderPanel)
+        Me.Controls.Add(Me.MainPanel)
         Me.DoubleBuffered = True
         Me.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Icon = CType(resources.GetObject(StringTable.GetString390()), System.Drawing.Icon)
@@ -773,16 +773,16 @@ Partial Class MainForm
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ReplaceContextMenu.ResumeLayout(False)
         Me.FindContextMenu.ResumeLayout(False)
-        Me.HeaderPanel.ResumeLayout(False)
+        Me.MainPanel.ResumeLayout(False)
         Me.MainLayoutPanel.ResumeLayout(False)
         Me.MainLayoutPanel.PerformLayout()
         Me.MenuToolStrip.ResumeLayout(False)
         Me.MenuToolStrip.PerformLayout()
         Me.ListLayoutPanel.ResumeLayout(False)
-        Me.ToolbarPanel.ResumeLayout(False)
-        Me.ContentPanel.ResumeLayout(False)
-        Me.FooterPanel.ResumeLayout(False)
-        Me.FooterPanel.PerformLayout()
+        Me.OptionsListPanel.ResumeLayout(False)
+        Me.StepOnePanel.ResumeLayout(False)
+        Me.StepTwoPanel.ResumeLayout(False)
+        Me.StepTwoPanel.PerformLayout()
         Me.MainMenuStrip.ResumeLayout(False)
         Me.MainMenuStrip.PerformLayout()
         Me.StatusLine.ResumeLayout(False)

@@ -181,7 +181,7 @@ Partial Public Class MainForm
     Friend WithEvents FindAnyCharacterMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ScanWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents ExportWorker As System.ComponentModel.BackgroundWorker
-    Friend WithEvents HeaderPanel As System.Windows.Forms.Panel
+    Friend WithEvents MainPanel As System.Windows.Forms.Panel
     Friend WithEvents MainLayoutPanel As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents MainMenuStrip As System.Windows.Forms.MenuStrip
     Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -202,16 +202,16 @@ Partial Public Class MainForm
     Friend WithEvents CountLabel As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents StartButton As System.Windows.Forms.Button
     Friend WithEvents ListLayoutPanel As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents FooterPanel As System.Windows.Forms.Panel
-    Friend WithEvents TitleLabel As System.Windows.Forms.Label
-    Friend WithEvents ContentPanel As System.Windows.Forms.Panel
-    Friend WithEvents StatusLabel As System.Windows.Forms.Label
+    Friend WithEvents StepTwoPanel As System.Windows.Forms.Panel
+    Friend WithEvents StepTwoLabel As System.Windows.Forms.Label
+    Friend WithEvents StepOnePanel As System.Windows.Forms.Panel
+    Friend WithEvents StepOneLabel As System.Windows.Forms.Label
     Friend WithEvents FileListView As System.Windows.Forms.ListView
     Friend WithEvents NameColumn As System.Windows.Forms.ColumnHeader
-    Friend WithEvents SizeColumn As System.Windows.Forms.ColumnHeader
-    Friend WithEvents DateColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents PathColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents StatusColumn As System.Windows.Forms.ColumnHeader
     Friend WithEvents ButtonLayoutPanel As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents ToolbarPanel As System.Windows.Forms.Panel
+    Friend WithEvents OptionsListPanel As System.Windows.Forms.Panel
     Friend WithEvents ThumbnailWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents PreviewPanel As System.Windows.Forms.Panel
 End Class
