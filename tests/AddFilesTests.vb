@@ -24,26 +24,26 @@ Public Class AddFilesTests
         Assert.Equal(paths.Select(Function(p) Path.GetFileName(p)), rows.Select(Function(row) row.Text))
         Assert.Equal(paths, rows.Select(Function(row) row.SubItems(1).Text))
         Assert.Equal(3, _form.ProgressBar.Value)
-        Assert.False(_form.PreviewPanel.Visible)
+        Assert.False(_form.ProcessPanel.Visible)
     End Sub
 
     <Fact>
     Sub PickingAListedFileAgainOrCancellingLeavesTheListAsItWas()
         PickFiles("a.docx", "b.doc")
-        Dim status = _form.CountLabel.Text
+        Dim status = _form.StatusTextLabel.Text
         PickFiles("b.doc")
         Assert.Equal(2, _form.FileListView.Items.Count)
         PickFiles()
         Assert.Equal(2, _form.FileListView.Items.Count)
-        Assert.Equal(status, _form.CountLabel.Text)
+        Assert.Equal(status, _form.StatusTextLabel.Text)
     End Sub
 
     <Fact>
     Sub AFailedLoadLeavesBusyModeAndShowsWhyInTheStatusLine()
-        AddHandler _form.PreviewLabel.TextChanged, Sub() Throw New IOException("unreadable")
+        AddHandler _form.ProcessStatusLabel.TextChanged, Sub() Throw New IOException("unreadable")
         PickFiles("a.docx")
-        Assert.False(_form.PreviewPanel.Visible)
-        Assert.Equal("unreadable", _form.CountLabel.Text)
+        Assert.False(_form.ProcessPanel.Visible)
+        Assert.Equal("unreadable", _form.StatusTextLabel.Text)
     End Sub
 
     ''' <summary>

@@ -7,7 +7,7 @@ Public Class MainFormTests
         Using form As New MainForm()
             form.Show()
             Assert.True(form.Visible)
-            Assert.False(form.PreviewPanel.Visible)
+            Assert.False(form.ProcessPanel.Visible)
             Assert.Empty(form.FileListView.Items)
         End Using
     End Sub

@@ -8,7 +8,7 @@ Partial Public Class MainForm
    ''' new control instance moves those handlers to it, and setting a field to Nothing detaches
    ''' them.
    ''' </summary>
-   Friend WithEvents PreviewLabel As System.Windows.Forms.Label
+   Friend WithEvents ProcessStatusLabel As System.Windows.Forms.Label
    Friend WithEvents StopButton As System.Windows.Forms.Button
    Friend WithEvents ProgressBar As System.Windows.Forms.ProgressBar
    Friend WithEvents OptionsListBox As System.Windows.Forms.ListBox

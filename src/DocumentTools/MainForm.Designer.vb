@@ -79,13 +79,13 @@ Partial Class MainForm
         Me.HelpSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusLine = New System.Windows.Forms.StatusStrip()
-        Me.StatusMessageLabel = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.StatusCaptionLabel = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ProgressLabel = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.CountLabel = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.StatusTextLabel = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ButtonLayoutPanel = New System.Windows.Forms.TableLayoutPanel()
         Me.ThumbnailWorker = New System.ComponentModel.BackgroundWorker()
-        Me.PreviewPanel = New System.Windows.Forms.Panel()
-        Me.PreviewLabel = New System.Windows.Forms.Label()
+        Me.ProcessPanel = New System.Windows.Forms.Panel()
+        Me.ProcessStatusLabel = New System.Windows.Forms.Label()
         Me.StopButton = New System.Windows.Forms.Button()
         Me.ProgressBar = New System.Windows.Forms.ProgressBar()
         Me.OptionsPanel = New System.Windows.Forms.Panel()
@@ -102,7 +102,7 @@ Partial Class MainForm
         Me.StepTwoPanel.SuspendLayout()
         Me.MainMenuStrip.SuspendLayout()
         Me.StatusLine.SuspendLayout()
-        Me.PreviewPanel.SuspendLayout()
+        Me.ProcessPanel.SuspendLayout()
         Me.OptionsPanel.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -633,7 +633,7 @@ Partial Class MainForm
         'StatusLine
         '
         Me.StatusLine.BackColor = System.Drawing.Color.Transparent
-        Me.StatusLine.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StatusMessageLabel, Me.ProgressLabel, Me.CountLabel})
+        Me.StatusLine.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StatusCaptionLabel, Me.ProgressLabel, Me.StatusTextLabel})
         Me.StatusLine.Location = New System.Drawing.Point(1, 619)
         Me.StatusLine.Name = StringTable.GetString379()
         Me.StatusLine.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
@@ -641,11 +641,11 @@ Partial Class MainForm
         Me.StatusLine.TabIndex = 4
         Me.StatusLine.Text = StringTable.GetString379()
         '
-        'StatusMessageLabel
+        'StatusCaptionLabel
         '
-        Me.StatusMessageLabel.Name = StringTable.GetString380()
-        Me.StatusMessageLabel.Size = New System.Drawing.Size(39, 16)
-        Me.StatusMessageLabel.Text = StringTable.GetString351()
+        Me.StatusCaptionLabel.Name = StringTable.GetString380()
+        Me.StatusCaptionLabel.Size = New System.Drawing.Size(39, 16)
+        Me.StatusCaptionLabel.Text = StringTable.GetString351()
         '
         'ProgressLabel
         '
@@ -653,11 +653,11 @@ Partial Class MainForm
         Me.ProgressLabel.Size = New System.Drawing.Size(10, 16)
         Me.ProgressLabel.Text = StringTable.GetString244()
         '
-        'CountLabel
+        'StatusTextLabel
         '
-        Me.CountLabel.Name = StringTable.GetString382()
-        Me.CountLabel.Size = New System.Drawing.Size(29, 16)
-        Me.CountLabel.Text = StringTable.GetString265()
+        Me.StatusTextLabel.Name = StringTable.GetString382()
+        Me.StatusTextLabel.Size = New System.Drawing.Size(29, 16)
+        Me.StatusTextLabel.Text = StringTable.GetString265()
         '
         'ButtonLayoutPanel
         '
@@ -673,30 +673,30 @@ Partial Class MainForm
         Me.ButtonLayoutPanel.Size = New System.Drawing.Size(200, 100)
         Me.ButtonLayoutPanel.TabIndex = 0
         '
-        'PreviewPanel
+        'ProcessPanel
         '
-        Me.PreviewPanel.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.PreviewPanel.BackColor = System.Drawing.Color.LightYellow
-        Me.PreviewPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.PreviewPanel.Controls.Add(Me.PreviewLabel)
-        Me.PreviewPanel.Controls.Add(Me.StopButton)
-        Me.PreviewPanel.Controls.Add(Me.ProgressBar)
-        Me.PreviewPanel.Location = New System.Drawing.Point(258, 281)
-        Me.PreviewPanel.Name = StringTable.GetString384()
-        Me.PreviewPanel.Size = New System.Drawing.Size(420, 80)
-        Me.PreviewPanel.TabIndex = 118
-        Me.PreviewPanel.Visible = False
+        Me.ProcessPanel.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.ProcessPanel.BackColor = System.Drawing.Color.LightYellow
+        Me.ProcessPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.ProcessPanel.Controls.Add(Me.ProcessStatusLabel)
+        Me.ProcessPanel.Controls.Add(Me.StopButton)
+        Me.ProcessPanel.Controls.Add(Me.ProgressBar)
+        Me.ProcessPanel.Location = New System.Drawing.Point(258, 281)
+        Me.ProcessPanel.Name = StringTable.GetString384()
+        Me.ProcessPanel.Size = New System.Drawing.Size(420, 80)
+        Me.ProcessPanel.TabIndex = 118
+        Me.ProcessPanel.Visible = False
         '
-        'PreviewLabel
+        'ProcessStatusLabel
         '
-        Me.PreviewLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.PreviewLabel.Location = New System.Drawing.Point(11, 9)
-        Me.PreviewLabel.Name = StringTable.GetString385()
-        Me.PreviewLabel.Size = New System.Drawing.Size(399, 34)
-        Me.PreviewLabel.TabIndex = 5
-        Me.PreviewLabel.Text = StringTable.GetString13()
-        Me.PreviewLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.PreviewLabel.UseCompatibleTextRendering = True
+        Me.ProcessStatusLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ProcessStatusLabel.Location = New System.Drawing.Point(11, 9)
+        Me.ProcessStatusLabel.Name = StringTable.GetString385()
+        Me.ProcessStatusLabel.Size = New System.Drawing.Size(399, 34)
+        Me.ProcessStatusLabel.TabIndex = 5
+        Me.ProcessStatusLabel.Text = StringTable.GetString13()
+        Me.ProcessStatusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.ProcessStatusLabel.UseCompatibleTextRendering = True
         '
         'StopButton
         '
@@ -759,7 +759,7 @@ Partial Class MainForm
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ClientSize = New System.Drawing.Size(936, 643)
         Me.Controls.Add(Me.OptionsPanel)
-        Me.Controls.Add(Me.PreviewPanel)
+        Me.Controls.Add(Me.ProcessPanel)
         Me.Controls.Add(Me.MainPanel)
         Me.DoubleBuffered = True
         Me.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -787,7 +787,7 @@ Partial Class MainForm
         Me.MainMenuStrip.PerformLayout()
         Me.StatusLine.ResumeLayout(False)
         Me.StatusLine.PerformLayout()
-        Me.PreviewPanel.ResumeLayout(False)
+        Me.ProcessPanel.ResumeLayout(False)
         Me.OptionsPanel.ResumeLayout(False)
         Me.OptionsPanel.PerformLayout()
         Me.ResumeLayout(False)

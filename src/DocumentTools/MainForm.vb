@@ -60,8 +60,8 @@ Partial Public Class MainForm
     ''' loading, so each selection is loaded only once.
     ''' </summary>
     Sub ResetFileListView()
-        PreviewLabel.Text = StringTable.GetString70
-        ' Lets the preview label repaint before the list load holds up the UI thread.
+        ProcessStatusLabel.Text = StringTable.GetString70
+        ' Lets the process status label repaint before the list load holds up the UI thread.
         Application.DoEvents()
         ' Repainting is suspended while many items are added, then resumed by EndUpdate below,
         ' also when loading fails.
@@ -81,15 +81,15 @@ Partial Public Class MainForm
     ''' </summary>
     Sub EnterBusyMode()
         ProgressBar.Value = 0
-        PreviewPanel.Visible = True
-        PreviewPanel.BringToFront()
+        ProcessPanel.Visible = True
+        ProcessPanel.BringToFront()
     End Sub
 
     ''' <summary>
     ''' Hides the busy panel again.
     ''' </summary>
     Sub ExitBusyMode()
-        PreviewPanel.Visible = False
+        ProcessPanel.Visible = False
     End Sub
 
     ''' <summary>
@@ -130,7 +130,7 @@ Partial Public Class MainForm
 
             ' Any failure while picking or loading files is shown in the status line instead of
             ' being thrown out of the click handler.
-            CountLabel.Text = ex.Message
+            StatusTextLabel.Text = ex.Message
             ExitBusyMode()
         End Try
     End Sub
@@ -197,9 +197,9 @@ Partial Public Class MainForm
     Friend WithEvents HelpSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusLine As System.Windows.Forms.StatusStrip
-    Friend WithEvents StatusMessageLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusCaptionLabel As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ProgressLabel As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents CountLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusTextLabel As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents StartButton As System.Windows.Forms.Button
     Friend WithEvents ListLayoutPanel As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents StepTwoPanel As System.Windows.Forms.Panel
@@ -213,6 +213,6 @@ Partial Public Class MainForm
     Friend WithEvents ButtonLayoutPanel As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents OptionsListPanel As System.Windows.Forms.Panel
     Friend WithEvents ThumbnailWorker As System.ComponentModel.BackgroundWorker
-    Friend WithEvents PreviewPanel As System.Windows.Forms.Panel
+    Friend WithEvents ProcessPanel As System.Windows.Forms.Panel
 End Class
 End Namespace
