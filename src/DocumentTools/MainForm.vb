@@ -59,7 +59,7 @@ Partial Public Class MainForm
     ''' before this runs, because Length is read without a Nothing check. It is cleared after
     ''' loading, so each selection is loaded only once.
     ''' </summary>
-    Sub ResetFileListView()
+    Sub UpdateFileListView()
         ProcessStatusLabel.Text = StringTable.GetString70
         ' Lets the process status label repaint before the list load holds up the UI thread.
         Application.DoEvents()
@@ -124,7 +124,7 @@ Partial Public Class MainForm
             ProgressBar.Maximum = _selectedFiles.Length
             ' Busy mode is entered before the list reload and left after it, or in the Catch below.
             EnterBusyMode()
-            ResetFileListView()
+            UpdateFileListView()
             ExitBusyMode()
         Catch ex As Exception
 
